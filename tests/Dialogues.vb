@@ -15,7 +15,11 @@ Module Dialogues
     End Sub
 
     Function Saisir(texte As String) As Action(Of Form)
-        Return Sub(f) f.Controls.OfType(Of TextBox)().First().Text = texte
+        Return Sub(f)
+                   For Each t In f.Controls.OfType(Of TextBox)()
+                       t.Text = texte
+                   Next
+               End Sub
     End Function
 
     Private Sub minuterie_Tick(sender As Object, e As EventArgs) Handles minuterie.Tick
