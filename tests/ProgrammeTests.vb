@@ -41,4 +41,28 @@ Public Class ProgrammeTests
         a.OK_Button.PerformClick()
         Assert.False(a.Visible)
     End Sub
+    <Fact>
+    Sub Visualiser_ouvre_le_visualiseur_sur_la_ressource_choisie()
+        Dim f = Principale()
+        f.ListView1.Items(0).Selected = True
+        f.VisualiserToolStripMenuItem.PerformClick()
+        Assert.True(f.Visualiseur.Visible And Not f.ListView1.Visible And f.ImprimerToolStripMenuItem.Enabled)
+        Assert.Equal("Visualiseur de ressources", f.etat_navi.Text)
+    End Sub
+
+    <Fact>
+    Sub Sommaire_ouvre_la_page_d_aide_dans_le_navigateur()
+        ' le navigateur est ici « touch » : l'ouverture se voit à la date de la page
+        Dim aide = Chemin("help/help.html")
+        IO.File.SetLastWriteTime(aide, New Date(2000, 1, 1))
+        Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", IO.Path.GetFullPath(Chemin("../../../../stubs/help-viewer")))
+        Environment.SetEnvironmentVariable("BROWSER", "touch")
+        Repondre()
+        Principale().SommaireToolStripMenuItem.PerformClick()
+        For i = 1 To 50
+            If IO.File.GetLastWriteTime(aide).Year > 2000 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.True(IO.File.GetLastWriteTime(aide).Year > 2000)
+    End Sub
 End Class
