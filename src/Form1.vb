@@ -662,6 +662,8 @@ Public Class Form1
         ' sauvergadre de la base de données
         Try
             bddserv.Save(Application.StartupPath & "\bdd_evol.xml")
+            ' rechargement de la base en mémoire pour que les affichages montrent la nouvelle base
+            bdd.Load(Application.StartupPath & "\bdd_evol.xml")
         Catch ex As Exception
             MsgBox("Une erreur s'est produite lors de la MàJ de la base, rééssayez ultérieurement", MsgBoxStyle.OkOnly, "Erreur de MàJ Bdd")
             Exit Sub

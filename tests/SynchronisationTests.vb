@@ -31,6 +31,8 @@ Public Class SynchronisationTests
         End Using
         Assert.Equal("Notification: La mise à jour de la base s'est achevée avec succès", Vus.Last())
         Assert.Equal(Lire(Site & "/Contenus/pages/bdd_evol.xml"), Lire(Chemin("bdd_evol.xml")))
+        f.ToutToolStripMenuItem.PerformClick()
+        Assert.Contains("MoveWindow", Titres(f))
         Assert.Contains("MoveWindow", Titres(Principale()))
     End Sub
 
