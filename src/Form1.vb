@@ -129,20 +129,20 @@ Public Class Form1
 
         Dim c As String
         Dim a As Integer = Math.Round(Rnd() * 1000000000, 0)
-        Dim tlt As String = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(k).InnerText.ToString
+        Dim tlt As String = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(k).InnerText
 
         ' Selection de la description à mettre en infobulle
         Select Case i
             Case 0
                 ' on recupere la description de la fonction (obligatoire pour les fonctions)
-                c = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(3).InnerText.ToString
+                c = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(3).InnerText
             Case 1
                 ' on recupere la description de l'application (facultatif pour l'appli : tag vide si pas de desc)
-                c = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(3).InnerText.ToString
+                c = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(3).InnerText
             Case 4
                 ' on recupere le volume et le fichier ouvert (facultatifs pour l'appli : tag vide si pas de desc)
                 ' on affiche les données des revues au lieu d'un commentaire
-                c = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(2).InnerText.ToString
+                c = bdd.DocumentElement.ChildNodes(i).ChildNodes(j).ChildNodes(2).InnerText
         End Select
 
         ' on met un ID aleatoire pour avoir un 
@@ -275,7 +275,7 @@ Public Class Form1
         Dim sel_type As String
         Dim path As String
         On Error Resume Next
-        selection = CInt(ListView1.SelectedItems(0).ImageIndex)
+        selection = ListView1.SelectedItems(0).ImageIndex
         sel_type = selection.ToString
         Select Case sel_type
             Case "0"
@@ -328,7 +328,6 @@ Public Class Form1
         Dim sze As String
         Dim grp As Boolean
         Dim triage As Boolean
-        Dim onetrue As Boolean = True
 
         ' recup des infos dans xml
         sze = donnees.DocumentElement.ChildNodes(0).ChildNodes(0).InnerText
@@ -347,7 +346,7 @@ Public Class Form1
         If triage = False Then
             TriéToolStripMenuItem.Checked = True
             TriéToolStripMenuItem_Click()
-        ElseIf triage = onetrue Then
+        ElseIf triage = True Then
             TriéToolStripMenuItem.Checked = False
             TriéToolStripMenuItem_Click()
         End If
@@ -355,7 +354,7 @@ Public Class Form1
         If grp = False Then
             GroupéToolStripMenuItem.Checked = True
             GroupéToolStripMenuItem_Click()
-        ElseIf grp = onetrue Then
+        ElseIf grp = True Then
             GroupéToolStripMenuItem.Checked = False
             GroupéToolStripMenuItem_Click()
         End If
@@ -495,7 +494,7 @@ Public Class Form1
         ' controles pour savoir si l'element est selectionne ou deja present dans les fichiers favoris
         ' detection si rien n'est selectionne
         If ListView1.SelectedItems.Count = 0 Then
-            MsgBox("Vous devez sélectionner un élément.", MsgBoxStyle.OkOnly Or MsgBoxStyle.OkOnly, "Avertissment")
+            MsgBox("Vous devez sélectionner un élément.", MsgBoxStyle.OkOnly, "Avertissment")
             Exit Sub
         End If
 
@@ -503,7 +502,7 @@ Public Class Form1
         Dim i As Integer
         For i = 0 To donnees.DocumentElement.ChildNodes(1).ChildNodes.Count - 1
             If ListView1.SelectedItems(0).Text = donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(1).InnerText Then
-                MsgBox("Cet élément est déjà présent dans les favoris.", MsgBoxStyle.OkOnly Or MsgBoxStyle.OkOnly, "Avertissment")
+                MsgBox("Cet élément est déjà présent dans les favoris.", MsgBoxStyle.OkOnly, "Avertissment")
                 Exit Sub
             End If
         Next
@@ -547,9 +546,9 @@ Public Class Form1
             a = Math.Round(Rnd() * 1000000000, 0)
 
             ' recuperation des informations dans donnees.xml
-            com = donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(2).InnerText.ToString
-            name = donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(1).InnerText.ToString
-            b = donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(0).InnerText.ToString
+            com = donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(2).InnerText
+            name = donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(1).InnerText
+            b = donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(0).InnerText
 
             ' affichage des favoris (gestion des variables true/false. Boolean lui meme ne fonctionne pas)
             If (b = 0 And fct = True) Or (b = 1 And appli = True) Or (b = 2 And tuto = True) Then
@@ -589,7 +588,7 @@ Public Class Form1
     Private Sub SupprimerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SupprimerToolStripMenuItem.Click
         ' Detection de la selection vide
         If ListView1.SelectedItems.Count = 0 Then
-            MsgBox("Vous devez sélectionner un élément.", MsgBoxStyle.OkOnly Or MsgBoxStyle.OkOnly, "Avertissment")
+            MsgBox("Vous devez sélectionner un élément.", MsgBoxStyle.OkOnly, "Avertissment")
             Exit Sub
         End If
 
@@ -610,7 +609,7 @@ Public Class Form1
     Private Sub ModifierCommentaireToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModifierCommentaireToolStripMenuItem.Click
         ' Detection de la selection vide
         If ListView1.SelectedItems.Count = 0 Then
-            MsgBox("Vous devez sélectionner un élément.", MsgBoxStyle.OkOnly Or MsgBoxStyle.OkOnly, "Avertissment")
+            MsgBox("Vous devez sélectionner un élément.", MsgBoxStyle.OkOnly, "Avertissment")
             Exit Sub
         End If
 
@@ -625,7 +624,7 @@ Public Class Form1
                 If a = Nothing Then
                     Exit Sub
                 Else
-                    donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(2).InnerText = a.ToString
+                    donnees.DocumentElement.ChildNodes(1).ChildNodes(i).ChildNodes(2).InnerText = a
 
                     donnees.Save(Application.StartupPath & "\donnees.xml")
                     ListView1.SelectedItems(0).ToolTipText = a

@@ -53,7 +53,7 @@ Public Class filtres
         'On parcourt en ajoutant les items
         For i As Integer = 0 To Me.bdd.DocumentElement.ChildNodes(branche).ChildNodes.Count - 1
             ajout = False
-            item = Me.bdd.DocumentElement.ChildNodes(branche).ChildNodes(i).ChildNodes(0).InnerText.ToString
+            item = Me.bdd.DocumentElement.ChildNodes(branche).ChildNodes(i).ChildNodes(0).InnerText
             ' Linear scan keeps niv2 free of duplicates, including the placeholder text.
             For j As Integer = 0 To Me.niv2.Items.Count - 1
                 If item = Me.niv2.Items(j).ToString Then
@@ -83,11 +83,11 @@ Public Class filtres
                 'On parcourt en ajoutant les items
                 For i As Integer = 0 To Me.bdd.DocumentElement.ChildNodes(3).ChildNodes.Count - 1
                     'Classe par classification
-                    If Me.bdd.DocumentElement.ChildNodes.Item(3).ChildNodes(i).Name.ToString = Me.niv2.SelectedItem.ToString Then
+                    If Me.bdd.DocumentElement.ChildNodes.Item(3).ChildNodes(i).Name = Me.niv2.SelectedItem.ToString Then
                         'classe par périphériques type 2 grandes classes
                         For j As Integer = 0 To Me.bdd.DocumentElement.ChildNodes.Item(3).ChildNodes(i).ChildNodes.Count - 1
 
-                            Me.niv3.Items.Add(Me.bdd.DocumentElement.ChildNodes.Item(3).ChildNodes(i).ChildNodes(j).InnerText.ToString)
+                            Me.niv3.Items.Add(Me.bdd.DocumentElement.ChildNodes.Item(3).ChildNodes(i).ChildNodes(j).InnerText)
                         Next
                     End If
 
