@@ -422,15 +422,15 @@ Public Class Form1
 
     Private Sub PetiteToolStripMenuItem_Click() Handles PetiteToolStripMenuItem.Click
         ' Modif Taille de l'imagelist (pr petite icones)
-        Dim Position As Size
-        Position.Width = 64
-        Position.Height = 64
+        Dim Taille As Size
+        Taille.Width = 64
+        Taille.Height = 64
         'Modif du menu
         PetiteToolStripMenuItem.Checked = True
         MoyenneToolStripMenuItem.Checked = False
         GrandeToolStripMenuItem.Checked = False
         'Modif Taille
-        ImageList1.ImageSize = Position
+        ImageList1.ImageSize = Taille
 
         imagelistdraw()
 
@@ -438,15 +438,15 @@ Public Class Form1
 
     Private Sub MoyenneToolStripMenuItem_Click() Handles MoyenneToolStripMenuItem.Click
         ' Modif Taille de l'imagelist (pr moyenne icones)
-        Dim Position As Size
-        Position.Width = 96
-        Position.Height = 96
+        Dim Taille As Size
+        Taille.Width = 96
+        Taille.Height = 96
         'Modif du menu
         PetiteToolStripMenuItem.Checked = False
         MoyenneToolStripMenuItem.Checked = True
         GrandeToolStripMenuItem.Checked = False
         'Modif Taille
-        ImageList1.ImageSize = Position
+        ImageList1.ImageSize = Taille
 
         imagelistdraw()
 
@@ -454,15 +454,15 @@ Public Class Form1
 
     Private Sub GrandeToolStripMenuItem_Click() Handles GrandeToolStripMenuItem.Click
         ' Modif Taille de l'imagelist (pr grandes icones)
-        Dim Position As Size
-        Position.Width = 128
-        Position.Height = 128
+        Dim Taille As Size
+        Taille.Width = 128
+        Taille.Height = 128
         'Modif du menu
         PetiteToolStripMenuItem.Checked = False
         MoyenneToolStripMenuItem.Checked = False
         GrandeToolStripMenuItem.Checked = True
         'Modif Taille
-        ImageList1.ImageSize = Position
+        ImageList1.ImageSize = Taille
 
         imagelistdraw()
 
